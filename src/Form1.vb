@@ -23,10 +23,29 @@ Public Class Form1
         AutoScroll = True
     End Sub
 
+    ' Where the text of the next page to print begins.
+    Private printedLength As Integer
+
+    Private Sub PrintDocument1_BeginPrint(sender As System.Object, e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        printedLength = 0
+    End Sub
+
     Private Sub PrintDocument1_PrintPage(sender As System.Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        ' Draws plain text in one call at the top-left margin corner. Editor colours and fonts are
-        ' not printed, and with HasMorePages left False only one page is produced.
-        e.Graphics.DrawString(RichTextBox1.Text, New Font("MS P 明朝", 11), Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top)
+        ' Draws plain text within the margins, where long lines wrap, and carries what did not fit
+        ' to the next page. Editor colours and fonts are not printed.
+        ' The page is laid out in points, as Mono draws printed text in points whatever the unit;
+        ' the margins come in hundredths of an inch.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim m As Rectangle = e.MarginBounds
+        Dim area As New RectangleF(m.X * 0.72F, m.Y * 0.72F, m.Width * 0.72F, m.Height * 0.72F)
+        Dim printFont As New Font("MS P 明朝", 11)
+        Dim rest As String = RichTextBox1.Text.Substring(printedLength)
+        Dim format As New StringFormat(StringFormatFlags.LineLimit)
+        Dim charactersFitted, linesFilled As Integer
+        e.Graphics.MeasureString(rest, printFont, area.Size, format, charactersFitted, linesFilled)
+        e.Graphics.DrawString(rest, printFont, Brushes.Black, area, format)
+        printedLength += charactersFitted
+        e.HasMorePages = printedLength < RichTextBox1.Text.Length
 
     End Sub
 
