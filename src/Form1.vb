@@ -12,8 +12,8 @@ Public Class Form1
         ' With no text selected, the colour applies to what is typed next at the caret.
         RichTextBox1.SelectionColor = Color.Pink
         ' Only family and size carry over, so any bold or italic on the selection returns to
-        ' regular here.
-        RichTextBox1.SelectionFont = New Font(backupfont.FontFamily, backupfont.Size)
+        ' regular here. A selection in more than one font has no SelectionFont and keeps its fonts.
+        If backupfont IsNot Nothing Then RichTextBox1.SelectionFont = New Font(backupfont.FontFamily, backupfont.Size)
         ' Clicking the button took focus away, so it is handed back for typing to go on at once.
         RichTextBox1.Focus()
     End Sub
@@ -65,7 +65,7 @@ Public Class Form1
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Dim backupfont As Font = RichTextBox1.SelectionFont
         RichTextBox1.SelectionColor = Color.Black
-        RichTextBox1.SelectionFont = New Font(backupfont.FontFamily, backupfont.Size)
+        If backupfont IsNot Nothing Then RichTextBox1.SelectionFont = New Font(backupfont.FontFamily, backupfont.Size)
         RichTextBox1.Focus()
     End Sub
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
