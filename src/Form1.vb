@@ -1,8 +1,8 @@
 Public Class Form1
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        Dim f2 As New Form3
-        f2.Owner = Me
-        f2.Show()
+        Dim f3 As New Form3
+        f3.Owner = Me
+        f3.Show()
         ' Show returns at once, so this form is disabled by hand. It stays disabled until Enabled
         ' is set back to True.
         Me.Enabled = False
@@ -97,9 +97,9 @@ Public Class Form1
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutToolStripMenuItem.Click
-        Dim f3 As New Form2
-        f3.Owner = Me
-        f3.Show()
+        Dim f2 As New Form2
+        f2.Owner = Me
+        f2.Show()
         Me.Enabled = False
 
     End Sub
